@@ -59,21 +59,15 @@ Public Class HackTheSystemTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub WrongWordShowsPicture200()
+    ' A wrong word puts picture "200" in the picture box; a blank entry, the Jurassic Park one.
+    <Theory>
+    <InlineData("dinosaurio", "HA HA HAAAA you didn´t say the magic word!", "200")>
+    <InlineData("", "Dont Be So troll ! ", "Jurassic-Park-Gifs-jurassic-park-28760581-500-276")>
+    Public Sub OtherEntriesChangeThePicture(entry As String, message As String, picture As String)
         Using window As New Form1()
             window.Show()
-            Assert.Equal("HA HA HAAAA you didn´t say the magic word!", Hack(window, "dinosaurio"))
-            Assert.Equal(Global.TorviLor.My.Resources._200.Size, window.PictureBox1.Image.Size)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub BlankEntryShowsTheJurassicParkPicture()
-        Using window As New Form1()
-            window.Show()
-            Assert.Equal("Dont Be So troll ! ", Hack(window, ""))
-            Assert.Equal(Global.TorviLor.My.Resources.Jurassic_Park_Gifs_jurassic_park_28760581_500_276.Size, window.PictureBox1.Image.Size)
+            Assert.Equal(message, Hack(window, entry))
+            Assert.Equal(Global.TorviLor.My.Resources.ResourceManager.GetObject(picture).Size, window.PictureBox1.Image.Size)
         End Using
     End Sub
 
