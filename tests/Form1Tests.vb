@@ -1,3 +1,4 @@
+' Windows Forms under Mono crashes when two test classes drive windows on two threads at once.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class Form1Tests
@@ -30,7 +31,8 @@ End Class
 Public Class HackTheSystemTests
 
     ' Types the entry, clicks "Hack the System" and returns the text of the message box that the
-    ' click shows, which a Windows Forms Timer started before the click closes.
+    ' click shows, which a Windows Forms Timer started before the click closes. Mono's message box
+    ' form keeps its text in the field msgbox_text.
     Private Shared Function Hack(window As Form1, entry As String) As String
         Dim message As String = Nothing
         Using timer As New Timer With {.Interval = 200}
